@@ -42,7 +42,7 @@ Public Class main
             Dim sCLI As String = " "
 
             For Each action As Process In Process.GetProcessesByName("updater")
-                If Not action.StartInfo.FileName = Diagnostics.Process.GetCurrentProcess.StartInfo.FileName Then
+                If Not action.Id = Diagnostics.Process.GetCurrentProcess.Id Then
                     Try : action.Kill()
                     Catch ex As Exception
                         MsgBox("Updater.exe was found running already and couldn't be killed. Please kill the process in task manager and try updating again.", MsgBoxStyle.Critical)
@@ -70,6 +70,12 @@ Public Class main
                 File.SetAttributes("bond.exe", System.IO.FileAttributes.Normal)
                 File.Delete("bond.exe")
             Catch ex As Exception
+                If File.Exists("bond.exe") Then
+                    MsgBox("Bond.exe couldn't be replaced. Please close the game and try updating again.", MsgBoxStyle.Critical)
+                    Me.Close()
+                    Application.Exit()
+                    Exit Sub
+                End If
             End Try
 
             Try

@@ -25,6 +25,10 @@ Module ProcessSuspend
     Private Function ResumeThread(ByVal hThread As IntPtr) As Integer
     End Function
 
+    <DllImport("kernel32.dll")> _
+    Private Function CloseHandle(ByVal hObject As IntPtr) As Boolean
+    End Function
+
     ''' <summary>
     ''' Each call raises every thread's suspend count by one, and a thread runs again only after as
     ''' many ResumeProcess calls. GetProcessById throws if no process has this id.
@@ -47,6 +51,7 @@ Module ProcessSuspend
             End If
 
             SuspendThread(pOpenThread)
+            CloseHandle(pOpenThread)
         Next
     End Sub
 
@@ -64,6 +69,7 @@ Module ProcessSuspend
             End If
 
             ResumeThread(pOpenThread)
+            CloseHandle(pOpenThread)
         Next
     End Sub
 

@@ -20,6 +20,7 @@ Public Class WelcomeScreen
         If Not Directory.Exists("Data") Then
             MsgBox("The Data directory was not found. Please unzip the entire patch before attempting to install.", MsgBoxStyle.Critical)
             Me.Close()
+            Exit Sub
         End If
 
         If Directory.Exists(defaultnightfirefolder & "\bond") Then

@@ -1,7 +1,8 @@
-/* Stand-in for Windows' kernel32.dll, which Linux does not have: OpenThread, SuspendThread and
- * ResumeThread alone, as ProcessSuspend calls them. A handle is the Linux thread id. SuspendThread
- * stops the thread with SIGSTOP, which on Linux stops its whole process. As on Windows, the suspend
- * count belongs to the thread, not to the caller, so it is kept in a file that every process sees. */
+/* Stand-in for Windows' kernel32.dll, which Linux does not have: OpenThread, SuspendThread,
+ * ResumeThread and CloseHandle alone, as ProcessSuspend calls them. A handle is the Linux thread
+ * id. SuspendThread stops the thread with SIGSTOP, which on Linux stops its whole process. As on
+ * Windows, the suspend count belongs to the thread, not to the caller, so it is kept in a file that
+ * every process sees. */
 #include <signal.h>
 #include <stdint.h>
 #include <stdio.h>
@@ -76,4 +77,11 @@ unsigned int ResumeThread(void *thread)
             kill((pid_t)(uintptr_t)thread, SIGCONT);
     }
     return count;
+}
+
+/* A handle is only the thread id, so there is nothing to release. */
+int CloseHandle(void *handle)
+{
+    (void)handle;
+    return 1;
 }
