@@ -20,7 +20,7 @@ Public Class GetDirectory
 
     End Sub
 
-    Private Sub next_home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_getdirectory.Click
+    Private Sub next_getdirectory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_getdirectory.Click
         If Directorybox.Text = "" Then
             MsgBox("You did not select a folder. Please select a folder before attempting to install the update.")
             Exit Sub
@@ -59,7 +59,7 @@ Public Class GetDirectory
 
     End Sub
 
-    Private Sub GetDirectory_FormClosing1(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub GetDirectory_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         WelcomeScreen.ExitApplication()
     End Sub
 

@@ -15,7 +15,7 @@ Public Class WelcomeScreen
         killed = True
     End Sub
 
-    Private Sub Page1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WelcomeScreen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Check for required directories
         If Not Directory.Exists("Data") Then
             MsgBox("The Data directory was not found. Please unzip the entire patch before attempting to install.", MsgBoxStyle.Critical)
@@ -75,8 +75,7 @@ Public Class WelcomeScreen
                             Dim mainLocation As String
                             mainLocation = singleproc.MainModule.FileName
                             Dim Dirsplit As String() = mainLocation.Split("\"c)
-                            ' Drops the file name and its backslash, e.g. C:\Games\NF\Bond.exe (20
-                            ' chars, name 8) keeps 11, giving C:\Games\NF.
+                            ' Drops the file name and its backslash, leaving the game's folder.
                             mainLocation = mainLocation.Remove(mainLocation.Length - Dirsplit(Dirsplit.Length - 1).Length - 1)
                             Try
                                 ' A failed kill only warns; the detected folder is still used.
