@@ -8,7 +8,7 @@ Public Class main
             Using csp As New MD5CryptoServiceProvider
                 Dim HashBytes() As Byte = csp.ComputeHash(fStream)
                 ' ToString yields uppercase hex pairs joined by dashes, so stripping them gives
-                ' the 32-character form that sL must match exactly; the comparison is
+                ' the 32-character form that NewVersion must match exactly; the comparison is
                 ' case-sensitive.
                 Return BitConverter.ToString(HashBytes, 0).Replace("-", "")
             End Using
@@ -17,7 +17,7 @@ Public Class main
 
     Private Sub main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-            Dim sL As String = "6FF029AC21A0B3F07E67AB8F196C716F"
+            Dim NewVersion As String = "6FF029AC21A0B3F07E67AB8F196C716F"
 
             Dim FailedToUpdate As Boolean = False
 
@@ -25,7 +25,7 @@ Public Class main
             ' the game folder.
             If File.Exists("bond.exe") Then
                 Dim CrntVersion As String = Hash("bond.exe")
-                If sL = CrntVersion Then
+                If NewVersion = CrntVersion Then
                     MsgBox("Bond.exe is identical, cancelling Launcher update.")
                     FailedToUpdate = True
                 End If
@@ -41,23 +41,23 @@ Public Class main
 
             Dim sCLI As String = " "
 
-            For Each action As Process In Process.GetProcessesByName("updater")
-                If Not action.Id = Diagnostics.Process.GetCurrentProcess.Id Then
-                    Try : action.Kill()
+            For Each otherUpdater As Process In Process.GetProcessesByName("updater")
+                If Not otherUpdater.Id = Diagnostics.Process.GetCurrentProcess.Id Then
+                    Try : otherUpdater.Kill()
                     Catch ex As Exception
                         MsgBox("Updater.exe was found running already and couldn't be killed. Please kill the process in task manager and try updating again.", MsgBoxStyle.Critical)
                     End Try
                 End If
             Next
 
-            For Each otheraction As Process In Process.GetProcessesByName("bond2")
-                Try : otheraction.Kill()
+            For Each launcher As Process In Process.GetProcessesByName("bond2")
+                Try : launcher.Kill()
                 Catch ex As Exception
                 End Try
             Next
 
-            For Each otheraction As Process In Process.GetProcessesByName("bond")
-                Try : otheraction.Kill()
+            For Each launcher As Process In Process.GetProcessesByName("bond")
+                Try : launcher.Kill()
                 Catch ex As Exception
                 End Try
             Next
